@@ -1,0 +1,672 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class CargaDescDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class RES_TEMPRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property COD_RUA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.COD_RUAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'COD_RUA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.COD_RUAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property EST_REF() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.EST_REFColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EST_REF' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.EST_REFColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property EST_DESCAR() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.EST_DESCARColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EST_DESCAR' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.EST_DESCARColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CAMADA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.CAMADAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CAMADA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.CAMADAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MATERIAL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.MATERIALColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MATERIAL' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.MATERIALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DM() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.DMColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DM' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.DMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VFRETE() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.VFRETEColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VFRETE' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.VFRETEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TOT_FRETE() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.TOT_FRETEColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TOT_FRETE' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.TOT_FRETEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property OBS() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.OBSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OBS' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.OBSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property COD_USU() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.COD_USUColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'COD_USU' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.COD_USUColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DIST_MIN() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.DIST_MINColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DIST_MIN' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.DIST_MINColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HORAINI_CA() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.HORAINI_CAColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HORAINI_CA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.HORAINI_CAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HORAINI_DE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.HORAINI_DEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HORAINI_DE' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.HORAINI_DEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property HORAFIM_DE() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.HORAFIM_DEColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'HORAFIM_DE' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.HORAFIM_DEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property VOLUME() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.VOLUMEColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'VOLUME' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.VOLUMEColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DM_FIXO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.DM_FIXOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DM_FIXO' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.DM_FIXOColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property NUM_CAMADA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.NUM_CAMADAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NUM_CAMADA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.NUM_CAMADAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property CPF_MOT() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.CPF_MOTColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CPF_MOT' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.CPF_MOTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property COD_MOT() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.COD_MOTColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'COD_MOT' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.COD_MOTColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property PLACA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.PLACAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PLACA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.PLACAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property MOTORISTA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.MOTORISTAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MOTORISTA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.MOTORISTAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property TIPO() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.TIPOColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TIPO' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.TIPOColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property DIST_REAL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.DIST_REALColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DIST_REAL' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.DIST_REALColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SEQ_ID_CARGA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.SEQ_ID_CARGAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SEQ_ID_CARGA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.SEQ_ID_CARGAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property SEQ_ID_DESCARGA() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableRES_TEMP.SEQ_ID_DESCARGAColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SEQ_ID_DESCARGA' in table 'RES_TEMP' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRES_TEMP.SEQ_ID_DESCARGAColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCHAVENull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.CHAVEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCHAVENull()
+            Me(Me.tableRES_TEMP.CHAVEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDATANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.DATAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDATANull()
+            Me(Me.tableRES_TEMP.DATAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCOD_OBRANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.COD_OBRAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCOD_OBRANull()
+            Me(Me.tableRES_TEMP.COD_OBRAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCOD_FORNNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.COD_FORNColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCOD_FORNNull()
+            Me(Me.tableRES_TEMP.COD_FORNColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsSEQUENCIANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.SEQUENCIAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetSEQUENCIANull()
+            Me(Me.tableRES_TEMP.SEQUENCIAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNOME_JAZNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.NOME_JAZColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNOME_JAZNull()
+            Me(Me.tableRES_TEMP.NOME_JAZColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCOD_PROPNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.COD_PROPColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCOD_PROPNull()
+            Me(Me.tableRES_TEMP.COD_PROPColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCOD_LOCADONull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.COD_LOCADOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCOD_LOCADONull()
+            Me(Me.tableRES_TEMP.COD_LOCADOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCOD_RUANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.COD_RUAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCOD_RUANull()
+            Me(Me.tableRES_TEMP.COD_RUAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsEST_REFNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.EST_REFColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetEST_REFNull()
+            Me(Me.tableRES_TEMP.EST_REFColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsEST_DESCARNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.EST_DESCARColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetEST_DESCARNull()
+            Me(Me.tableRES_TEMP.EST_DESCARColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCAMADANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.CAMADAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCAMADANull()
+            Me(Me.tableRES_TEMP.CAMADAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMATERIALNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.MATERIALColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMATERIALNull()
+            Me(Me.tableRES_TEMP.MATERIALColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDMNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.DMColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDMNull()
+            Me(Me.tableRES_TEMP.DMColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsVFRETENull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.VFRETEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetVFRETENull()
+            Me(Me.tableRES_TEMP.VFRETEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTOT_FRETENull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.TOT_FRETEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTOT_FRETENull()
+            Me(Me.tableRES_TEMP.TOT_FRETEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsOBSNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.OBSColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetOBSNull()
+            Me(Me.tableRES_TEMP.OBSColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCOD_USUNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.COD_USUColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCOD_USUNull()
+            Me(Me.tableRES_TEMP.COD_USUColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDIST_MINNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.DIST_MINColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDIST_MINNull()
+            Me(Me.tableRES_TEMP.DIST_MINColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsHORAINI_CANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.HORAINI_CAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetHORAINI_CANull()
+            Me(Me.tableRES_TEMP.HORAINI_CAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsHORAINI_DENull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.HORAINI_DEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetHORAINI_DENull()
+            Me(Me.tableRES_TEMP.HORAINI_DEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsHORAFIM_DENull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.HORAFIM_DEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetHORAFIM_DENull()
+            Me(Me.tableRES_TEMP.HORAFIM_DEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsVOLUMENull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.VOLUMEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetVOLUMENull()
+            Me(Me.tableRES_TEMP.VOLUMEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDM_FIXONull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.DM_FIXOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDM_FIXONull()
+            Me(Me.tableRES_TEMP.DM_FIXOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsNUM_CAMADANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.NUM_CAMADAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetNUM_CAMADANull()
+            Me(Me.tableRES_TEMP.NUM_CAMADAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCPF_MOTNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.CPF_MOTColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCPF_MOTNull()
+            Me(Me.tableRES_TEMP.CPF_MOTColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsCOD_MOTNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.COD_MOTColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetCOD_MOTNull()
+            Me(Me.tableRES_TEMP.COD_MOTColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsPLACANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.PLACAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetPLACANull()
+            Me(Me.tableRES_TEMP.PLACAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsMOTORISTANull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.MOTORISTAColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetMOTORISTANull()
+            Me(Me.tableRES_TEMP.MOTORISTAColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsTIPONull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.TIPOColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetTIPONull()
+            Me(Me.tableRES_TEMP.TIPOColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function IsDIST_REALNull() As Boolean
+            Return Me.IsNull(Me.tableRES_TEMP.DIST_REALColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub SetDIST_REALNull()
+            Me(Me.tableRES_TEMP.DIST_REALColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+End Class
