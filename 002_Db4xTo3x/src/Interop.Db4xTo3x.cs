@@ -44,7 +44,6 @@ namespace Db4xTo3x {
         }
 
         public void Dispose() {
-            Finalize();
             GC.SuppressFinalize(this);
         }
     }
