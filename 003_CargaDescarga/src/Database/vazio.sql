@@ -1,0 +1,2 @@
+-- vazio.mdb: an empty database, no tables. VACUUM makes sqlite3 write the file.
+VACUUM;
