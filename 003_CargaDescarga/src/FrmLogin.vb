@@ -30,7 +30,11 @@ Public Class FrmLogin
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Posted rather than called: MDIMain is still disabled by this dialog while it closes, and a
+    ''' disabled form ignores Close.
+    ''' </summary>
     Private Sub FrmLogin_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        If Not Logado Then MDIMain.FechaPrograma()
+        If Not Logado Then MDIMain.BeginInvoke(New MethodInvoker(AddressOf MDIMain.FechaPrograma))
     End Sub
 End Class

@@ -62,6 +62,7 @@ End Class
 
 Public Class KryptonLabel
     Inherits Label
+    Implements System.ComponentModel.ISupportInitialize
 
     Private ReadOnly PropValues As ContentValues
     Private PropLabelStyle As LabelStyle
@@ -89,10 +90,17 @@ Public Class KryptonLabel
 
     Public Property PaletteMode() As PaletteMode
     Public Property DirtyPaletteCounter() As Integer
+
+    Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+    End Sub
+
+    Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+    End Sub
 End Class
 
 Public Class KryptonButton
     Inherits Button
+    Implements System.ComponentModel.ISupportInitialize
 
     Private ReadOnly PropValues As ContentValues
 
@@ -109,4 +117,10 @@ Public Class KryptonButton
 
     Public Property PaletteMode() As PaletteMode
     Public Property DirtyPaletteCounter() As Integer
+
+    Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+    End Sub
+
+    Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+    End Sub
 End Class
