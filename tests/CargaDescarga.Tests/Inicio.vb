@@ -46,4 +46,18 @@ Public Class Inicio
         End Using
         Assert.True(principal.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub ASecondCopyStartedBesideARunningOneClosesItself()
+        Dim copia As New ProcessStartInfo(Path.Combine(Pasta, "CargaDescarga"), "CargaDescarga.exe") With {.UseShellExecute = False, .WorkingDirectory = Pasta}
+        Dim primeira As Process = Process.Start(copia)
+        Try
+            Threading.Thread.Sleep(3000)
+            Dim segunda As Process = Process.Start(copia)
+            Assert.True(segunda.WaitForExit(30000))
+            Assert.False(primeira.HasExited)
+        Finally
+            primeira.Kill()
+        End Try
+    End Sub
 End Class
