@@ -2,6 +2,9 @@
 ' in RdkInst.log, next to itself, that it ran and with which arguments, and exits.
 Module Programa
     Sub Main(ByVal Argumentos() As String)
-        File.AppendAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "RdkInst.log"), Date.Now.ToString("s") & " " & String.Join(" ", Argumentos) & Environment.NewLine)
+        ' Started by a Windows path ("...\RdkInst\RdkInst.exe"), which Mono (MONO_IOMAP) opens but does
+        ' not split into folder and name: the folder is taken from the path itself.
+        Dim Pasta As String = Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\", "/"))
+        File.AppendAllText(Path.Combine(Pasta, "RdkInst.log"), Date.Now.ToString("s") & " " & String.Join(" ", Argumentos) & Environment.NewLine)
     End Sub
 End Module

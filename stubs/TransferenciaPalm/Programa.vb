@@ -3,7 +3,9 @@
 ' each listed .mdb between its PC path and the folder Palm next to itself, which stands for the handheld.
 Module Programa
     Function Main() As Integer
-        Dim Pasta As String = AppDomain.CurrentDomain.BaseDirectory
+        ' The program starts it by a Windows path ("...\TransferenciaPalm.exe"), which Mono (MONO_IOMAP)
+        ' opens but does not split into folder and name: the folder is taken from the path itself.
+        Dim Pasta As String = Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\", "/"))
         Dim Palm As String = Path.Combine(Pasta, "Palm")
         Dim Comandos As String = File.ReadAllText(Path.Combine(Pasta, "comandos.txt")).Trim()
         Dim Recebe As Boolean = Comandos.StartsWith("0-")
