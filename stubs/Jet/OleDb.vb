@@ -388,7 +388,8 @@ Namespace Global.System.Data.OleDb
                 Next
                 output.Append(String.Join(",", fields)).Append(vbCrLf)
             Next
-            IO.File.WriteAllText(file, output.ToString(), Text.Encoding.Default)
+            ' Without a byte order mark, as Jet writes (Mono's Encoding.Default would put one first).
+            IO.File.WriteAllText(file, output.ToString(), New Text.UTF8Encoding(False))
             Return rows.Rows.Count
         End Function
 
