@@ -1,0 +1,15 @@
+' Mono's DataGridView, where it differs from Windows in what these grids rest on.
+Partial Class FrmPendencias
+
+    ''' <summary>
+    ''' Mono raises no CellContentDoubleClick for text cells: a double-click on a cell opens the
+    ''' details as a double-click on its text does on Windows.
+    ''' </summary>
+    Private Sub GRIDCARGA_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GRIDCARGA.CellDoubleClick
+        If e.RowIndex >= 0 And e.ColumnIndex >= 0 Then GRIDCARGA_CellContentDoubleClick(sender, e)
+    End Sub
+
+    Private Sub GRIDDESCARGA_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GRIDDESCARGA.CellDoubleClick
+        If e.RowIndex >= 0 And e.ColumnIndex >= 0 Then GRIDDESCARGA_CellContentDoubleClick(sender, e)
+    End Sub
+End Class
