@@ -24,6 +24,19 @@ Public Module Ambiente
         Return CType(formularios.GetType().GetProperty("MDIMain").GetValue(formularios), MDIMain)
     End Function
 
+    ''' <summary>Logs in through the program's login (admin of a fresh database unless given) and returns MDIMain.</summary>
+    Public Function Entrar(Optional ByVal Usuario As String = "admin", Optional ByVal Senha As String = "admin") As MDIMain
+        Dim principal As MDIMain = MDIPrincipal()
+        Using New Dialogos(Sub(login)
+                               Controle(Of TextBox)(login, "TxtUsuario").Text = Usuario
+                               Controle(Of TextBox)(login, "TxtSenha").Text = Senha
+                               Clicar(login, "CmdEntrar")
+                           End Sub)
+            principal.Show()
+        End Using
+        Return principal
+    End Function
+
     Public Function Sql(ByVal comando As String, ParamArray valores() As Object) As DataTable
         Using conexao As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Pasta, "CargaDesc.mdb"))
             conexao.Open()

@@ -11,17 +11,6 @@ Public Class Cadastros
         NovoBanco()
     End Sub
 
-    Private Shared Function Entrar(ByVal Usuario As String, ByVal Senha As String) As MDIMain
-        Dim principal As MDIMain = MDIPrincipal()
-        Using New Dialogos(Sub(login)
-                               Controle(Of TextBox)(login, "TxtUsuario").Text = Usuario
-                               Controle(Of TextBox)(login, "TxtSenha").Text = Senha
-                               Clicar(login, "CmdEntrar")
-                           End Sub)
-            principal.Show()
-        End Using
-        Return principal
-    End Function
 
     ''' <summary>A row of the table whose every column holds the number n (a text column holds "n").</summary>
     Private Shared Sub Linha(ByVal Tabela As String, ByVal n As Integer)
@@ -47,7 +36,7 @@ Public Class Cadastros
             Linha(tabela, 1)
             If tabela <> "SERVICO" Then Linha(tabela, 2)
         Next
-        Dim principal As MDIMain = Entrar("admin", "admin")
+        Dim principal As MDIMain = Entrar()
         Menu(principal, "Mostrar dados")
         Dim dados As Form = principal.MdiChildren.Single()
         Dim combo As ComboBox = Controle(Of ComboBox)(dados, "CmbTabelas")
@@ -103,7 +92,7 @@ Public Class Cadastros
 
     <Fact>
     Public Sub SystemFoldersChosenAreShownAndSavedAndACancelledChoiceChangesNothing()
-        Dim principal As MDIMain = Entrar("admin", "admin")
+        Dim principal As MDIMain = Entrar()
         Menu(principal, "Pastas do sistema")
         Dim pastas As Form = principal.MdiChildren.Single()
         Using New Dialogos(Dialogos.Botao("Cancel"))
@@ -124,7 +113,7 @@ Public Class Cadastros
 
     <Fact>
     Public Sub UserRegistrationRefusesEachEmptyFieldAndAnExistingUserAddsOneWhoLogsInAndDeletesItFromTheGrid()
-        Dim principal As MDIMain = Entrar("admin", "admin")
+        Dim principal As MDIMain = Entrar()
         Menu(principal, "Cadastro de usuários")
         Dim usuarios As Form = principal.MdiChildren.Single()
         Using dialogos As New Dialogos(Dialogos.Botao("OK"), Dialogos.Botao("OK"), Dialogos.Botao("OK"), Dialogos.Botao("OK"))

@@ -13,17 +13,6 @@ Public Class Relacionamentos
         MDIPrincipal().Close()
     End Sub
 
-    Private Shared Function Entrar() As MDIMain
-        Dim principal As MDIMain = MDIPrincipal()
-        Using New Dialogos(Sub(login)
-                               Controle(Of TextBox)(login, "TxtUsuario").Text = "admin"
-                               Controle(Of TextBox)(login, "TxtSenha").Text = "admin"
-                               Clicar(login, "CmdEntrar")
-                           End Sub)
-            principal.Show()
-        End Using
-        Return principal
-    End Function
 
     ''' <summary>A loading of 2026-08-01 at this time; plate ABC1234 unless given.</summary>
     Private Shared Sub Carga(ByVal Id As String, ByVal Hora As String, Optional ByVal Material As String = "AREIA", Optional ByVal Obra As String = "O1", Optional ByVal Placa As String = "ABC1234")

@@ -64,19 +64,6 @@ Public Class Relatorios
         principal.Close()
     End Sub
 
-    ''' <summary>Logs in as admin and returns the main window.</summary>
-    Private Function Entrar() As MDIMain
-        Dim principal As MDIMain = MDIPrincipal()
-        Using dialogos As New Dialogos(
-            Sub(login)
-                Controle(Of TextBox)(login, "TxtUsuario").Text = "admin"
-                Controle(Of TextBox)(login, "TxtSenha").Text = "admin"
-                Clicar(login, "CmdEntrar")
-            End Sub)
-            principal.Show()
-        End Using
-        Return principal
-    End Function
 
     ''' <summary>What the report viewer shows: its header, and the rows of its grid.</summary>
     Private Shared Function Visor(ByVal Viewer As Control) As Tuple(Of String, List(Of DataGridViewRow))
