@@ -31,9 +31,10 @@ Public Class Relatorios
 
     <Fact>
     Public Sub GeneralReportSumsEachPlateAndMaterialOfTheSiteFromTheFirstToTheLastDay()
-        Sql("INSERT INTO RES_SAIDA (DATA, COD_OBRA, PLACA, MATERIAL, VOLUME) VALUES ('2024-03-01', '10', 'AAA1111', 'Brita', '10'), " &
-            "('2024-03-31', '10', 'AAA1111', 'Brita', '5'), ('2024-03-15', '10', 'AAA1111', 'Areia', '7'), ('2024-03-10', '10', 'BBB2222', 'Brita', '3'), " &
-            "('2024-02-29', '10', 'AAA1111', 'Brita', '100'), ('2024-04-01', '10', 'AAA1111', 'Brita', '100'), ('2024-03-10', '20', 'AAA1111', 'Brita', '100')")
+        ' Unloadings as Palm to PC leaves them in RES_DESCARGA.
+        Sql("INSERT INTO RES_DESCARGA (SEQ_ID, DATA, COD_OBRA, PLACA, MATERIAL, VOLUME) VALUES ('D1', '2024-03-01', '10', 'AAA1111', 'Brita', '10'), " &
+            "('D2', '2024-03-31', '10', 'AAA1111', 'Brita', '5'), ('D3', '2024-03-15', '10', 'AAA1111', 'Areia', '7'), ('D4', '2024-03-10', '10', 'BBB2222', 'Brita', '3'), " &
+            "('D5', '2024-02-29', '10', 'AAA1111', 'Brita', '100'), ('D6', '2024-04-01', '10', 'AAA1111', 'Brita', '100'), ('D7', '2024-03-10', '20', 'AAA1111', 'Brita', '100')")
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Geral por Veículo")
         Dim relatorio As Form = principal.MdiChildren.Single()
