@@ -98,8 +98,8 @@ Public Class Cadastros
         Using New Dialogos(Dialogos.Botao("Cancel"))
             Clicar(pastas, "CmdPesquisarSaida")
         End Using
-        Assert.Equal("Saida", Controle(Of TextBox)(pastas, "TxtSaida").Text)
-        Assert.Equal("Saida", Valor("SELECT TxtSaida FROM Enderecos WHERE codigo = 1"))
+        Assert.Equal(".\Saida", Controle(Of TextBox)(pastas, "TxtSaida").Text)
+        Assert.Equal(".\Saida", Valor("SELECT TxtSaida FROM Enderecos WHERE codigo = 1"))
         ' Each Dialogos answers a window once, and a FolderBrowserDialog shows the same window each time.
         Using New Dialogos(Escolhe(pastas, "FolderEntrada", "/tmp/cargas/entrada"), Escolhe(pastas, "FolderSaida", "/tmp/cargas/saida"))
             Clicar(pastas, "CmdPesquisarEntrada")

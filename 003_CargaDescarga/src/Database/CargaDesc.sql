@@ -722,7 +722,9 @@ SET TIPO = CASE WHEN strftime(''%H'', HORAINI_DE) < ''06'' OR strftime(''%H'', H
 WHERE HORAINI_DE IS NOT NULL');
 
 -- What a fresh install needs. DATAS stays empty: the first run fills it (CRIADATA).
-INSERT INTO Enderecos (TxtEntrada, TxtSaida, codigo, InstalaPalm) VALUES ('Entrada', 'Saida', 1, 0);
+-- The folders are relative to the folder the program starts in; the leading ".\" lets Mono
+-- (MONO_IOMAP) find a file named below them with a backslash, as ClsArquivos does for jaz_obra.txt.
+INSERT INTO Enderecos (TxtEntrada, TxtSaida, codigo, InstalaPalm) VALUES ('.\Entrada', '.\Saida', 1, 0);
 
 -- Files the handheld sends (ClsArquivos.CarregarArquivosPalm).
 INSERT INTO TabelasPalmPC (NomeMDB) VALUES ('RES_CARGA.MDB'), ('RES_DESC.MDB'), ('PONTO.MDB');
