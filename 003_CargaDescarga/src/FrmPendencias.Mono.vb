@@ -12,4 +12,14 @@ Partial Class FrmPendencias
     Private Sub GRIDDESCARGA_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GRIDDESCARGA.CellDoubleClick
         If e.RowIndex >= 0 And e.ColumnIndex >= 0 Then GRIDDESCARGA_CellContentDoubleClick(sender, e)
     End Sub
+
+    ''' <summary>
+    ''' Mono's ComboBox, bound to a list that Load fills after the binding, shows the first plate but
+    ''' keeps none selected (SelectedValue Nothing), where Windows selects the list's current row; so
+    ''' the combo takes that row once Load is done, and Buscar searches the plate shown.
+    ''' </summary>
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        MyBase.OnLoad(e)
+        CmbPlaca.SelectedIndex = PLACASPENDENCIASBindingSource.Position
+    End Sub
 End Class

@@ -29,4 +29,14 @@ Partial Class FrmRelacionamento
             Next
         End If
     End Sub
+
+    ''' <summary>
+    ''' Mono's ComboBox, bound to a list that Load fills after the binding, shows the first plate but
+    ''' keeps none selected (SelectedValue Nothing), where Windows selects the list's current row; so
+    ''' the combo takes that row once Load is done, and Buscar searches the plate shown.
+    ''' </summary>
+    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        MyBase.OnLoad(e)
+        CmbPlaca.SelectedIndex = PLACASBindingSource.Position
+    End Sub
 End Class

@@ -61,14 +61,14 @@ Public Class Relacionamentos
         Carga("C9", "07:00", Placa:="XYZ9999")
         Descarga("D9", "08:00", Placa:="XYZ9999")
         Ligar("C9", "D9")
+        Carga("C8", "09:00", Placa:="XYZ9999")
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Pendências")
         Dim pendencias As Form = principal.MdiChildren.Single()
         Dim placas As ComboBox = Controle(Of ComboBox)(pendencias, "CmbPlaca")
-        Assert.Equal({"ABC1234"}, placas.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("PLACA"))))
-        Assert.Equal({"Total de relacionamentos: 1", "Total de cargas pendentes: 1", "Total de descargas pendentes: 1"}, Totais(pendencias))
+        Assert.Equal({"ABC1234", "XYZ9999"}, placas.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("PLACA"))))
+        Assert.Equal({"Total de relacionamentos: 1", "Total de cargas pendentes: 2", "Total de descargas pendentes: 1"}, Totais(pendencias))
 
-        placas.SelectedValue = "ABC1234"
         Clicar(pendencias, "CmdPesquisar")
         Assert.Equal({"C1"}, Ids(Grade(pendencias, "GRIDCARGA")))
         Assert.Equal({"D1"}, Ids(Grade(pendencias, "GRIDDESCARGA")))
@@ -78,7 +78,7 @@ Public Class Relacionamentos
 
         Assert.Equal({"C1-D1", "C9-D9"}, Ligacoes())
         Assert.Equal("Relacionamento criado", Controle(Of Control)(pendencias, "LblStatus").Text)
-        Assert.Equal({"Total de relacionamentos: 2", "Total de cargas pendentes: 0", "Total de descargas pendentes: 0"}, Totais(pendencias))
+        Assert.Equal({"Total de relacionamentos: 2", "Total de cargas pendentes: 1", "Total de descargas pendentes: 0"}, Totais(pendencias))
         Assert.Empty(Ids(Grade(pendencias, "GRIDCARGA")))
     End Sub
 
@@ -90,7 +90,6 @@ Public Class Relacionamentos
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Pendências")
         Dim pendencias As Form = principal.MdiChildren.Single()
-        Controle(Of ComboBox)(pendencias, "CmbPlaca").SelectedValue = "ABC1234"
         Clicar(pendencias, "CmdPesquisar")
         Using dialogos As New Dialogos(Dialogos.Botao("OK"), Dialogos.Botao("OK"), Dialogos.Botao("OK"))
             Grade(pendencias, "GRIDCARGA").ClearSelection()
@@ -121,7 +120,6 @@ Public Class Relacionamentos
         Dim cargas As DataGridView = Grade(relacionamento, "GRIDCARGA")
         Dim descargas As DataGridView = Grade(relacionamento, "GRIDDESCARGA")
         Assert.Equal({"Total de relacionamentos: 2", "Total de cargas pendentes: 0", "Total de descargas pendentes: 0"}, Totais(relacionamento))
-        Controle(Of ComboBox)(relacionamento, "CmbPlaca").SelectedValue = "ABC1234"
         Clicar(relacionamento, "CmdPesquisar")
         Assert.Equal({"C1", "C2"}, Ids(cargas))
         Assert.Equal({"D1", "D2"}, Ids(descargas))
@@ -153,7 +151,6 @@ Public Class Relacionamentos
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Relacionamentos")
         Dim relacionamento As Form = principal.MdiChildren.Single()
-        Controle(Of ComboBox)(relacionamento, "CmbPlaca").SelectedValue = "ABC1234"
         Clicar(relacionamento, "CmdPesquisar")
         Using dialogos As New Dialogos(Dialogos.Botao("OK"), Dialogos.Botao("OK"))
             Clicar(relacionamento, "CmdRemoverRelacionamento")
@@ -170,10 +167,10 @@ Public Class Relacionamentos
         Carga("C1", "07:00")
         Descarga("D1", "08:00")
         Ligar("C1", "D1")
+        Carga("C9", "07:00", Placa:="XYZ9999")
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Relacionamentos")
         Dim relacionamento As Form = principal.MdiChildren.Single()
-        Controle(Of ComboBox)(relacionamento, "CmbPlaca").SelectedValue = "ABC1234"
         Clicar(relacionamento, "CmdPesquisar")
         Dim detalhes As New Dictionary(Of String, String)
         Using New Dialogos(Sub(dialogo)

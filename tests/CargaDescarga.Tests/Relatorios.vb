@@ -9,8 +9,8 @@ Public Class Relatorios
     <Fact>
     Public Sub PrintPendingListsTheChosenSitesUnlinkedUnloadings()
         Sql("INSERT INTO JAZIDA (NOME_JAZ, COD_FORN) VALUES ('Pedreira', 'F1')")
-        Sql("INSERT INTO RES_DESCARGA (SEQ_ID, COD_OBRA, PLACA, NOME_JAZ, DATA) VALUES ('D1', '20', 'AAA1111', 'Pedreira', '2024-03-05'), " &
-            "('D2', '20', 'BBB2222', 'Pedreira', '2024-03-06'), ('D3', '20', 'CCC3333', 'Pedreira', '2024-03-07'), ('D4', '10', 'DDD4444', 'Pedreira', '2024-03-08')")
+        Sql("INSERT INTO RES_DESCARGA (SEQ_ID, COD_OBRA, PLACA, NOME_JAZ, DATA) VALUES ('D1', '10', 'AAA1111', 'Pedreira', '2024-03-05'), " &
+            "('D2', '10', 'BBB2222', 'Pedreira', '2024-03-06'), ('D3', '10', 'CCC3333', 'Pedreira', '2024-03-07'), ('D4', '20', 'DDD4444', 'Pedreira', '2024-03-08')")
         Sql("INSERT INTO CARGA_DESCARGA (SEQ_ID_CARGA, SEQ_ID_DESCARGA) VALUES ('C3', 'D3')")
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Imprimir Pendências")
@@ -18,7 +18,6 @@ Public Class Relatorios
         Dim obras As ComboBox = Controle(Of ComboBox)(relatorio, "CmbObra")
         Assert.Equal({"Rodovia", "Ponte"}, obras.Items.Cast(Of Object)().Select(Function(o) obras.GetItemText(o)))
 
-        obras.SelectedValue = "20"
         Using dialogos As New Dialogos(Dialogos.Botao("OK"))
             Clicar(relatorio, "CmdPesquisar")
             Assert.Equal({"2"}, dialogos.Mensagens)
