@@ -59,23 +59,27 @@ Public Class Cadastros
             Dim colunas As Integer = grade.ColumnCount
 
             ' The user edits the second row's last cell and moves to the first row, deletes the first row,
-            ' and adds a third. Mono's DataGridView fails when a row is typed into its new row, so the
-            ' row goes in through the grid's list, as that new row does.
+            ' and types a third row into the grid's new row, leaving it for the first row.
             grade.CurrentCell = grade.Rows(1).Cells(colunas - 1)
             grade.BeginEdit(True)
             grade.EditingControl.Text = "4"
             grade.CurrentCell = grade.Rows(0).Cells(0)
             grade.Rows(0).Selected = True
             Evento(grade, "OnKeyDown", New KeyEventArgs(Keys.Delete))
-            Dim novo As DataRowView = CType(CType(grade.DataSource, BindingSource).AddNew(), DataRowView)
+            grade.CurrentCell = grade.Rows(grade.NewRowIndex).Cells(0)
+            Application.DoEvents() ' entering the new row adds the row, posted (FrmGRID.Mono.vb)
             For c As Integer = 0 To colunas - 1
-                novo(c) = 3
+                grade.CurrentCell = grade.CurrentRow.Cells(c)
+                grade.BeginEdit(True)
+                grade.EditingControl.Text = "3"
             Next
-            novo.EndEdit()
+            grade.CurrentCell = grade.Rows(0).Cells(0)
+            Application.DoEvents() ' leaving it commits it, posted
             Clicar(dados, "btSalvar")
 
             Dim esperado As String() = {Texto(Enumerable.Repeat(CObj(2), colunas - 1).Concat({CObj(4)})), Texto(Enumerable.Repeat(CObj(3), colunas))}.OrderBy(Function(t) t).ToArray()
             Assert.Equal(esperado, NoBanco(tabela))
+            Assert.Equal(esperado, NaGrade(grade))
             Clicar(dados, "CmdPesquisar")
             Assert.Equal(esperado, NaGrade(grade))
         Next
