@@ -14,12 +14,12 @@ Partial Class FrmPendencias
     End Sub
 
     ''' <summary>
-    ''' Mono's ComboBox, bound to a list that Load fills after the binding, shows the first plate but
-    ''' keeps none selected (SelectedValue Nothing), where Windows selects the list's current row; so
-    ''' the combo takes that row once Load is done, and Buscar searches the plate shown.
+    ''' Mono's ComboBox, bound to a list that is filled after the binding (on Load, and again after
+    ''' each link), shows the first plate but keeps none selected (SelectedValue Nothing), where
+    ''' Windows selects the list's current row; so the combo takes that row after each fill, and
+    ''' Buscar searches the plate shown.
     ''' </summary>
-    Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
-        MyBase.OnLoad(e)
-        CmbPlaca.SelectedIndex = PLACASPENDENCIASBindingSource.Position
+    Private Sub PLACASPENDENCIASBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles PLACASPENDENCIASBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.Reset Then CmbPlaca.SelectedIndex = PLACASPENDENCIASBindingSource.Position
     End Sub
 End Class

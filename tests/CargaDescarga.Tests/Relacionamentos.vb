@@ -62,12 +62,13 @@ Public Class Relacionamentos
         Descarga("D9", "08:00", Placa:="XYZ9999")
         Ligar("C9", "D9")
         Carga("C8", "09:00", Placa:="XYZ9999")
+        Carga("C7", "09:00", Placa:="DEF5678")
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Pendências")
         Dim pendencias As Form = principal.MdiChildren.Single()
         Dim placas As ComboBox = Controle(Of ComboBox)(pendencias, "CmbPlaca")
-        Assert.Equal({"ABC1234", "XYZ9999"}, placas.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("PLACA"))))
-        Assert.Equal({"Total de relacionamentos: 1", "Total de cargas pendentes: 2", "Total de descargas pendentes: 1"}, Totais(pendencias))
+        Assert.Equal({"ABC1234", "DEF5678", "XYZ9999"}, placas.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("PLACA"))))
+        Assert.Equal({"Total de relacionamentos: 1", "Total de cargas pendentes: 3", "Total de descargas pendentes: 1"}, Totais(pendencias))
 
         Clicar(pendencias, "CmdPesquisar")
         Assert.Equal({"C1"}, Ids(Grade(pendencias, "GRIDCARGA")))
@@ -78,8 +79,11 @@ Public Class Relacionamentos
 
         Assert.Equal({"C1-D1", "C9-D9"}, Ligacoes())
         Assert.Equal("Relacionamento criado", Controle(Of Control)(pendencias, "LblStatus").Text)
-        Assert.Equal({"Total de relacionamentos: 2", "Total de cargas pendentes: 1", "Total de descargas pendentes: 0"}, Totais(pendencias))
+        Assert.Equal({"Total de relacionamentos: 2", "Total de cargas pendentes: 2", "Total de descargas pendentes: 0"}, Totais(pendencias))
         Assert.Empty(Ids(Grade(pendencias, "GRIDCARGA")))
+        ' The plate left the list: Buscar searches the plate the combo now shows.
+        Clicar(pendencias, "CmdPesquisar")
+        Assert.Equal({"C7"}, Ids(Grade(pendencias, "GRIDCARGA")))
     End Sub
 
     <Fact>
