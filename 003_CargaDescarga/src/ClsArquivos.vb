@@ -148,10 +148,9 @@ Public Class ClsArquivos
                     If IO.File.Exists(arquivoJazObra) Then
                         Inserir = ""
                         ReadJazObra = New System.IO.StreamReader(arquivoJazObra, System.Text.Encoding.Default)
-                        ' ReadLine returns Nothing at end of file, and VB compares that equal to
-                        ' "". A blank line therefore also ends the import, and later lines are
-                        ' never read.
-                        While linha <> ""
+                        ' ReadLine returns Nothing at end of file, which ends the loop. Blank
+                        ' lines are skipped and the lines after them are still read.
+                        While linha IsNot Nothing
                             linha = ReadJazObra.ReadLine()
                             If linha <> "" Then
                                 camposArquivo = linha.Split(";"c)
@@ -239,21 +238,21 @@ Public Class ClsArquivos
         Dim BD As New ClsBD
         Dim status As Boolean = False
         BD.abreBD()
-        ' Each call overwrites status, so only the MOTORISTA result is returned. A failure earlier
+        ' status is True only when every file was created. A failure earlier
         ' in the list does not stop the rest.
         status = CriaArquivo("CAM_ORD", "CAM_ORD", BD)
-        status = CriaArquivo("CAM_MAT", "CAM_MAT", BD)
-        status = CriaArquivo("CAMADA", "CAMADA", BD)
+        status = CriaArquivo("CAM_MAT", "CAM_MAT", BD) And status
+        status = CriaArquivo("CAMADA", "CAMADA", BD) And status
         ' The CREDITO file is filled from table CREDITO_Vazio, not from CREDITO.
-        status = CriaArquivo("CREDITO", "CREDITO_Vazio", BD)
-        status = CriaArquivo("JAZIDA", "JAZIDA", BD)
-        status = CriaArquivo("JAZ_OBRA", "JAZ_OBRA", BD)
-        status = CriaArquivo("OBRA", "OBRA", BD)
-        status = CriaArquivo("RUA", "RUA", BD)
-        status = CriaArquivo("USUARIO", "USUARIO", BD)
-        status = CriaArquivo("VEICULO", "VEICULO", BD)
-        status = CriaArquivo("MATERIAL", "MATERIAL", BD)
-        status = CriaArquivo("MOTORISTA", "MOTORISTA", BD)
+        status = CriaArquivo("CREDITO", "CREDITO_Vazio", BD) And status
+        status = CriaArquivo("JAZIDA", "JAZIDA", BD) And status
+        status = CriaArquivo("JAZ_OBRA", "JAZ_OBRA", BD) And status
+        status = CriaArquivo("OBRA", "OBRA", BD) And status
+        status = CriaArquivo("RUA", "RUA", BD) And status
+        status = CriaArquivo("USUARIO", "USUARIO", BD) And status
+        status = CriaArquivo("VEICULO", "VEICULO", BD) And status
+        status = CriaArquivo("MATERIAL", "MATERIAL", BD) And status
+        status = CriaArquivo("MOTORISTA", "MOTORISTA", BD) And status
         BD.Finaliza()
         Return status
     End Function
