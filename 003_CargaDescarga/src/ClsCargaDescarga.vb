@@ -4,27 +4,30 @@ Public Class ClsCargaDescarga
         Dim M, PriDescarga, CodObra, Placa, NJaz, Mat, HoraIniCarga As String
         BD1.abreBD()
         BD2.abreBD()
-        BD1.ComandoSql = "SELECT SEQ_ID, COD_OBRA, PLACA, NOME_JAZ, MATERIAL, HORAINI_CA FROM RES_CARGA WHERE NOME_JAZ <> '' ORDER BY PLACA, DATA, HORAINI_CA"
-        If BD1.SQL(ClsBD.TipoConsulta.DataReader, False) Then
-            While BD1.DataReader.Read
-                CodObra = BD1.DataReader("COD_OBRA")
-                Placa = BD1.DataReader("PLACA")
-                NJaz = BD1.DataReader("Nome_Jaz")
-                Mat = BD1.DataReader("Material")
-                M = BD1.DataReader("SEQ_ID")
-                HoraIniCarga = BD1.DataReader("HORAINI_CA")
+        Try
+            BD1.ComandoSql = "SELECT SEQ_ID, COD_OBRA, PLACA, NOME_JAZ, MATERIAL, HORAINI_CA FROM RES_CARGA WHERE NOME_JAZ <> '' ORDER BY PLACA, DATA, HORAINI_CA"
+            If BD1.SQL(ClsBD.TipoConsulta.DataReader, False) Then
+                While BD1.DataReader.Read
+                    CodObra = BD1.DataReader("COD_OBRA")
+                    Placa = BD1.DataReader("PLACA")
+                    NJaz = BD1.DataReader("Nome_Jaz")
+                    Mat = BD1.DataReader("Material")
+                    M = BD1.DataReader("SEQ_ID")
+                    HoraIniCarga = BD1.DataReader("HORAINI_CA")
 
-                BD2.ComandoSql = "SELECT SEQ_ID FROM RES_DESCARGA WHERE PLACA='" & Replace(Placa, "'", "''") & "' and Material = '" & Replace(Mat, "'", "''") & "' and Nome_Jaz = '" & Replace(NJaz, "'", "''") & "' and COD_OBRA = '" & Replace(CodObra, "'", "''") & "' and HORAINI_DE > #" & HoraIniCarga & "# and SEQ_ID Not In (select SEQ_ID_DESCARGA from CARGA_DESCARGA) ORDER BY DATA, HORAINI_DE"
-                If BD2.SQL(ClsBD.TipoConsulta.PrimeiroResultado, False) Then
-                    If Not BD2.PrimeiraLinha Is Nothing Then
-                        PriDescarga = BD2.PrimeiraLinha
-                        InsereRelacionamento(M, PriDescarga, BD2)
+                    BD2.ComandoSql = "SELECT SEQ_ID FROM RES_DESCARGA WHERE PLACA='" & Replace(Placa, "'", "''") & "' and Material = '" & Replace(Mat, "'", "''") & "' and Nome_Jaz = '" & Replace(NJaz, "'", "''") & "' and COD_OBRA = '" & Replace(CodObra, "'", "''") & "' and HORAINI_DE > #" & HoraIniCarga & "# and SEQ_ID Not In (select SEQ_ID_DESCARGA from CARGA_DESCARGA) ORDER BY DATA, HORAINI_DE"
+                    If BD2.SQL(ClsBD.TipoConsulta.PrimeiroResultado, False) Then
+                        If Not BD2.PrimeiraLinha Is Nothing Then
+                            PriDescarga = BD2.PrimeiraLinha
+                            InsereRelacionamento(M, PriDescarga, BD2)
+                        End If
                     End If
-                End If
-            End While
-        End If
-        BD1.Finaliza()
-        BD2.Finaliza()
+                End While
+            End If
+        Finally
+            BD1.Finaliza()
+            BD2.Finaliza()
+        End Try
     End Sub
 
     Sub InsereRelacionamento(CargaSEQ_ID As String, DesCargaSEQ_ID As String, BD As ClsBD)
