@@ -24,16 +24,19 @@ Public Class ClsUsuarios
         Dim BD As New ClsBD
 
         BD.abreBD()
-        BD.ComandoSql = "select Usuario, Nome, Senha, Administrador, Supervidor from Usuarios where Usuario = '" & Replace(UsuarioDoSistema, "'", "''") & "'"
-        BD.SQL(ClsBD.TipoConsulta.DataReader, False)
-        While BD.DataReader.Read()
-            PropUsuario.Usuario = BD.DataReader(0)
-            PropUsuario.Nome = BD.DataReader(1)
-            PropUsuario.Senha = BD.DataReader(2)
-            PropUsuario.Administrador = BD.DataReader(3)
-            PropUsuario.Supervidor = BD.DataReader(4)
-        End While
-        BD.Finaliza()
+        Try
+            BD.ComandoSql = "select Usuario, Nome, Senha, Administrador, Supervidor from Usuarios where Usuario = '" & Replace(UsuarioDoSistema, "'", "''") & "'"
+            BD.SQL(ClsBD.TipoConsulta.DataReader, False)
+            While BD.DataReader.Read()
+                PropUsuario.Usuario = BD.DataReader(0)
+                PropUsuario.Nome = BD.DataReader(1)
+                PropUsuario.Senha = BD.DataReader(2)
+                PropUsuario.Administrador = BD.DataReader(3)
+                PropUsuario.Supervidor = BD.DataReader(4)
+            End While
+        Finally
+            BD.Finaliza()
+        End Try
         BD = Nothing
     End Sub
 
