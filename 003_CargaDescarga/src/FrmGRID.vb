@@ -101,6 +101,9 @@ Public Class FrmGRID
             Case "JAZIDA/OBRA"
                 GRID.DataSource = JAZOBRABindingSource
                 JAZ_OBRATableAdapter.Update(Me.CargaDescDataSet.JAZ_OBRA)
+            Case "SERVIÇO"
+                GRID.DataSource = SERVICOBindingSource
+                SERVICOTableAdapter.Update(Me.CargaDescDataSet1.SERVICO)
         End Select
     End Sub
 

@@ -34,7 +34,7 @@ Public Class Cadastros
     Public Sub ShowDataShowsEachTableAndSavesItsEditedAddedAndDeletedRows()
         For Each tabela As String In Tabelas.Values
             Linha(tabela, 1)
-            If tabela <> "SERVICO" Then Linha(tabela, 2)
+            Linha(tabela, 2)
         Next
         Dim principal As MDIMain = Entrar()
         Menu(principal, "Mostrar dados")
@@ -50,11 +50,6 @@ Public Class Cadastros
             Clicar(dados, "CmdPesquisar")
             Application.DoEvents() ' the grid's new row comes back once the rows are in (FrmGRID.Mono.vb)
             Assert.Equal(NoBanco(tabela), NaGrade(grade))
-            If tabela = "SERVICO" Then
-                ' Shown only: Salvar has no case for it.
-                Assert.Equal("TOTAL: 1 registro.", total.Text)
-                Continue For
-            End If
             Assert.Equal("TOTAL: 2 registros.", total.Text)
             Dim colunas As Integer = grade.ColumnCount
 
