@@ -76,10 +76,12 @@ Public Class FrmPalm
             ReDim Preserve Nomes(Nomes.Length)
         End While
         tmpRs = Nothing
-        ' With no rows only the empty slot remains, so NomeArquivosMDB keeps its previous value.
+        ' With no rows only the empty slot remains, so NomeArquivosMDB becomes an empty list.
         If Nomes.Length > 1 Then
             ReDim Preserve Nomes(Nomes.Length - 2)
             NomeArquivosMDB = Nomes
+        Else
+            NomeArquivosMDB = New String() {}
         End If
     End Sub
     Private Sub CarregaNomesPCPalm()
@@ -99,6 +101,8 @@ Public Class FrmPalm
         If Nomes.Length > 1 Then
             ReDim Preserve Nomes(Nomes.Length - 2)
             NomeArquivosMDB = Nomes
+        Else
+            NomeArquivosMDB = New String() {}
         End If
     End Sub
 
