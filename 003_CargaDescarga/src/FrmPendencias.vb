@@ -27,6 +27,7 @@ Public Class FrmPendencias
     Private Sub GRIDCARGA_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GRIDCARGA.CellContentDoubleClick
         Dim FromDlgInf As New DlgInformativo
 
+        If e.RowIndex < 0 Then Exit Sub
         ' Cell 0 is the hidden SEQ_ID column.
         FromDlgInf.IDCarga = CStr(GRIDCARGA.Rows(e.RowIndex).Cells(0).Value)
         FromDlgInf.CarregaDados()
@@ -43,6 +44,7 @@ Public Class FrmPendencias
     Private Sub GRIDDESCARGA_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GRIDDESCARGA.CellContentDoubleClick
         Dim FromDlgInf As New DlgInformativo
 
+        If e.RowIndex < 0 Then Exit Sub
         FromDlgInf.IDDescarga = CStr(GRIDDESCARGA.Rows(e.RowIndex).Cells(0).Value)
         FromDlgInf.CarregaDados()
         FromDlgInf.ShowDialog()
@@ -106,58 +108,64 @@ Public Class FrmPendencias
         ' Keeps the button disabled while linking runs so a second click cannot start another
         ' link.
         DesabilitaBotoes(False)
-        If GRIDCARGA.SelectedRows.Count > 0 And GRIDDESCARGA.SelectedRows.Count > 0 Then
-            Dim objBD As New ClsBD()
-            Dim objCarregaDesc As New ClsCargaDescarga()
+        Try
+            If GRIDCARGA.SelectedRows.Count > 0 And GRIDDESCARGA.SelectedRows.Count > 0 Then
+                Dim objBD As New ClsBD()
+                Dim objCarregaDesc As New ClsCargaDescarga()
 
-            objBD.abreBD()
+                objBD.abreBD()
 
-            Dim dtCarga, dtDescarga As DateTime
-            Dim IDCarga, IDDescarga As String
-            Dim objJazCarga, objJazDesc As String
-            Dim PlacaCarga, PlacaDesc As String
-            Dim CodObraCarga, CodObraDesc As String
+                Try
+                    Dim dtCarga, dtDescarga As DateTime
+                    Dim IDCarga, IDDescarga As String
+                    Dim objJazCarga, objJazDesc As String
+                    Dim PlacaCarga, PlacaDesc As String
+                    Dim CodObraCarga, CodObraDesc As String
 
-            ' Cells are read by position in the designer column order: 0 SEQ_ID, 1 COD_OBRA, 3
-            ' start time, 4 NOME_JAZ, 5 MATERIAL. Adding or moving columns in the designer shifts
-            ' these indexes.
-            IDCarga = GRIDCARGA.SelectedRows(0).Cells(0).Value
-            IDDescarga = GRIDDESCARGA.SelectedRows(0).Cells(0).Value
+                    ' Cells are read by position in the designer column order: 0 SEQ_ID, 1 COD_OBRA, 3
+                    ' start time, 4 NOME_JAZ, 5 MATERIAL. Adding or moving columns in the designer shifts
+                    ' these indexes.
+                    IDCarga = GRIDCARGA.SelectedRows(0).Cells(0).Value
+                    IDDescarga = GRIDDESCARGA.SelectedRows(0).Cells(0).Value
 
-            CodObraCarga = GRIDCARGA.SelectedRows(0).Cells(1).Value
-            CodObraDesc = GRIDDESCARGA.SelectedRows(0).Cells(1).Value
+                    CodObraCarga = GRIDCARGA.SelectedRows(0).Cells(1).Value
+                    CodObraDesc = GRIDDESCARGA.SelectedRows(0).Cells(1).Value
 
-            PlacaCarga = GRIDCARGA.SelectedRows(0).Cells(4).Value
-            PlacaDesc = GRIDDESCARGA.SelectedRows(0).Cells(4).Value
+                    PlacaCarga = GRIDCARGA.SelectedRows(0).Cells(4).Value
+                    PlacaDesc = GRIDDESCARGA.SelectedRows(0).Cells(4).Value
 
-            objJazCarga = GRIDCARGA.SelectedRows(0).Cells(5).Value
-            objJazDesc = GRIDDESCARGA.SelectedRows(0).Cells(5).Value
+                    objJazCarga = GRIDCARGA.SelectedRows(0).Cells(5).Value
+                    objJazDesc = GRIDDESCARGA.SelectedRows(0).Cells(5).Value
 
-            dtCarga = CDate(GRIDCARGA.SelectedRows(0).Cells(3).Value)
-            dtDescarga = CDate(GRIDDESCARGA.SelectedRows(0).Cells(3).Value)
+                    dtCarga = CDate(GRIDCARGA.SelectedRows(0).Cells(3).Value)
+                    dtDescarga = CDate(GRIDDESCARGA.SelectedRows(0).Cells(3).Value)
 
-            ' All three fields must match exactly; otherwise nothing is written and the grids are
-            ' left as they are.
-            If CodObraCarga = CodObraDesc And PlacaCarga = PlacaDesc And objJazCarga = objJazDesc Then
-                ' Strict comparison, so a loading and an unloading with the same start time are
-                ' rejected.
-                If dtCarga < dtDescarga Then
-                    objCarregaDesc.InsereRelacionamento(IDCarga, IDDescarga, objBD)
-                    objBD.FechaBD()
-                    LblStatus.Text = "Relacionamento criado"
-                    RecarregaDados(CmbPlaca.SelectedValue)
-                Else
-                    MsgBox("O horário da Carga/Descarga não conferem", MsgBoxStyle.Information)
-                End If
+                    ' All three fields must match exactly; otherwise nothing is written and the grids are
+                    ' left as they are.
+                    If CodObraCarga = CodObraDesc And PlacaCarga = PlacaDesc And objJazCarga = objJazDesc Then
+                        ' Strict comparison, so a loading and an unloading with the same start time are
+                        ' rejected.
+                        If dtCarga < dtDescarga Then
+                            objCarregaDesc.InsereRelacionamento(IDCarga, IDDescarga, objBD)
+                            objBD.FechaBD()
+                            LblStatus.Text = "Relacionamento criado"
+                            RecarregaDados(CmbPlaca.SelectedValue)
+                        Else
+                            MsgBox("O horário da Carga/Descarga não conferem", MsgBoxStyle.Information)
+                        End If
+                    Else
+                        MsgBox("Os dados não conferem", MsgBoxStyle.Information)
+                    End If
+                Finally
+                    objBD.Finaliza()
+                End Try
+
             Else
-                MsgBox("Os dados não conferem", MsgBoxStyle.Information)
+                MsgBox("Selecione uma carga e uma descarga!", MsgBoxStyle.Information)
             End If
-            objBD.Finaliza()
-
-        Else
-            MsgBox("Selecione uma carga e uma descarga!", MsgBoxStyle.Information)
-        End If
-        DesabilitaBotoes(True)
+        Finally
+            DesabilitaBotoes(True)
+        End Try
     End Sub
 
 End Class

@@ -9,6 +9,7 @@ Public Class FrmRelacionamento
         Dim Informacao As New DlgInformativo
         Dim strIDCarga As String
         Dim strIDDesCarga As String
+        If e.RowIndex < 0 Then Exit Sub
         ' Cell 0 is the hidden SEQ_ID column.
         strIDCarga = Me.GRIDCARGA.Rows(e.RowIndex).Cells.Item(0).Value
         strIDDesCarga = ClsCargaDescarga.IDDesCargaRelacionamento(strIDCarga)
@@ -22,6 +23,7 @@ Public Class FrmRelacionamento
         Dim Informacao As New DlgInformativo
         Dim strIDCarga As String
         Dim strIDDesCarga As String
+        If e.RowIndex < 0 Then Exit Sub
         strIDDesCarga = Me.GRIDDESCARGA.Rows(e.RowIndex).Cells.Item(0).Value
         strIDCarga = ClsCargaDescarga.IDCargaRelacionamento(strIDDesCarga)
         Informacao.IDDescarga = strIDDesCarga
