@@ -24,7 +24,7 @@ Public Class FrmRelatorio
     Private Sub FrmRelatorio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         OBRATableAdapter.Fill(Me.CargaDescDataSet1.OBRA)
 
-        Me.ReldescargaspendentesTableAdapter1.Fill(Me.CargaDescDataSet1.RELDESCARGASPENDENTES, "10235")
+        Me.ReldescargaspendentesTableAdapter1.Fill(Me.CargaDescDataSet1.RELDESCARGASPENDENTES, CStr(CmbObra.SelectedValue))
 
 
         NomeArquivo = Application.StartupPath & "\" & PropNomeRelatorio

@@ -7,7 +7,7 @@ Public Class Relatorios
     End Sub
 
     <Fact>
-    Public Sub PrintPendingListsTheChosenSitesUnlinkedUnloadings()
+    Public Sub PrintPendingOpensOnTheShownSiteAndListsTheChosenSitesUnlinkedUnloadings()
         Sql("INSERT INTO JAZIDA (NOME_JAZ, COD_FORN) VALUES ('Pedreira', 'F1')")
         Sql("INSERT INTO RES_DESCARGA (SEQ_ID, COD_OBRA, PLACA, NOME_JAZ, DATA) VALUES ('D1', '10', 'AAA1111', 'Pedreira', '2024-03-05'), " &
             "('D2', '10', 'BBB2222', 'Pedreira', '2024-03-06'), ('D3', '10', 'CCC3333', 'Pedreira', '2024-03-07'), ('D4', '20', 'DDD4444', 'Pedreira', '2024-03-08')")
@@ -17,6 +17,7 @@ Public Class Relatorios
         Dim relatorio As Form = principal.MdiChildren.Single()
         Dim obras As ComboBox = Controle(Of ComboBox)(relatorio, "CmbObra")
         Assert.Equal({"Rodovia", "Ponte"}, obras.Items.Cast(Of Object)().Select(Function(o) obras.GetItemText(o)))
+        Assert.Equal({"AAA1111", "BBB2222"}, Visor(Controle(Of Control)(relatorio, "CRView")).Item2.Select(Function(r) CStr(r.Cells("PLACA").Value)))
 
         Using dialogos As New Dialogos(Dialogos.Botao("OK"))
             Clicar(relatorio, "CmdPesquisar")
