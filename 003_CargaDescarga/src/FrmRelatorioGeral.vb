@@ -78,6 +78,9 @@ Public Class FrmRelatorioGeral
         fVisualizador.CrystalReportViewer1.ReportSource = mCrys
         ' Opens as a modal window, so this form waits until the viewer is closed.
         fVisualizador.ShowDialog()
+        fVisualizador.Dispose()
+        mCrys.Close()
+        mCrys.Dispose()
 
 
     End Sub

@@ -12,6 +12,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
     End Class
 
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
+
         Private PropTitulo As String = ""
         Private NomeTabela As String = ""
         Private PropDados As DataTable
