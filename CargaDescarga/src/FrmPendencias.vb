@@ -25,13 +25,13 @@ Public Class FrmPendencias
     End Sub
 
     Private Sub GRIDCARGA_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GRIDCARGA.CellContentDoubleClick
-        Dim FromDlgInf As New DlgInformativo
+        Dim Informacao As New DlgInformativo
 
         If e.RowIndex < 0 Then Exit Sub
         ' Cell 0 is the hidden SEQ_ID column.
-        FromDlgInf.IDCarga = CStr(GRIDCARGA.Rows(e.RowIndex).Cells(0).Value)
-        FromDlgInf.CarregaDados()
-        FromDlgInf.ShowDialog()
+        Informacao.IDCarga = CStr(GRIDCARGA.Rows(e.RowIndex).Cells(0).Value)
+        Informacao.CarregaDados()
+        Informacao.ShowDialog()
 
     End Sub
 
@@ -42,12 +42,12 @@ Public Class FrmPendencias
 
 
     Private Sub GRIDDESCARGA_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GRIDDESCARGA.CellContentDoubleClick
-        Dim FromDlgInf As New DlgInformativo
+        Dim Informacao As New DlgInformativo
 
         If e.RowIndex < 0 Then Exit Sub
-        FromDlgInf.IDDescarga = CStr(GRIDDESCARGA.Rows(e.RowIndex).Cells(0).Value)
-        FromDlgInf.CarregaDados()
-        FromDlgInf.ShowDialog()
+        Informacao.IDDescarga = CStr(GRIDDESCARGA.Rows(e.RowIndex).Cells(0).Value)
+        Informacao.CarregaDados()
+        Informacao.ShowDialog()
 
     End Sub
 
@@ -118,8 +118,8 @@ Public Class FrmPendencias
                 Try
                     Dim dtCarga, dtDescarga As DateTime
                     Dim IDCarga, IDDescarga As String
-                    Dim objJazCarga, objJazDesc As String
-                    Dim PlacaCarga, PlacaDesc As String
+                    Dim MaterialCarga, MaterialDesc As String
+                    Dim JazidaCarga, JazidaDesc As String
                     Dim CodObraCarga, CodObraDesc As String
 
                     ' Cells are read by position in the designer column order: 0 SEQ_ID, 1 COD_OBRA, 3
@@ -131,18 +131,18 @@ Public Class FrmPendencias
                     CodObraCarga = GRIDCARGA.SelectedRows(0).Cells(1).Value
                     CodObraDesc = GRIDDESCARGA.SelectedRows(0).Cells(1).Value
 
-                    PlacaCarga = GRIDCARGA.SelectedRows(0).Cells(4).Value
-                    PlacaDesc = GRIDDESCARGA.SelectedRows(0).Cells(4).Value
+                    JazidaCarga = GRIDCARGA.SelectedRows(0).Cells(4).Value
+                    JazidaDesc = GRIDDESCARGA.SelectedRows(0).Cells(4).Value
 
-                    objJazCarga = GRIDCARGA.SelectedRows(0).Cells(5).Value
-                    objJazDesc = GRIDDESCARGA.SelectedRows(0).Cells(5).Value
+                    MaterialCarga = GRIDCARGA.SelectedRows(0).Cells(5).Value
+                    MaterialDesc = GRIDDESCARGA.SelectedRows(0).Cells(5).Value
 
                     dtCarga = CDate(GRIDCARGA.SelectedRows(0).Cells(3).Value)
                     dtDescarga = CDate(GRIDDESCARGA.SelectedRows(0).Cells(3).Value)
 
                     ' All three fields must match exactly; otherwise nothing is written and the grids are
                     ' left as they are.
-                    If CodObraCarga = CodObraDesc And PlacaCarga = PlacaDesc And objJazCarga = objJazDesc Then
+                    If CodObraCarga = CodObraDesc And JazidaCarga = JazidaDesc And MaterialCarga = MaterialDesc Then
                         ' Strict comparison, so a loading and an unloading with the same start time are
                         ' rejected.
                         If dtCarga < dtDescarga Then
