@@ -67,9 +67,9 @@ Public Class ClsBD
 
         Catch ex As OleDbException
             If ex.ErrorCode = -2147467259 AndAlso propComandoSql.Contains("SELECT * FROM [Text;") Then
-                Dim IndicePonto As Integer = propComandoSql.IndexOf("_")
-                Dim NomeArquivo As String = propComandoSql.Substring(12, IndicePonto - 12)
-                Dim ResultadoPrompt As MsgBoxResult = MsgBox("O arquivo " & NomeArquivo & ".txt está vazio.")
+                Dim IndiceSublinhado As Integer = propComandoSql.IndexOf("_")
+                Dim NomeArquivo As String = propComandoSql.Substring(12, IndiceSublinhado - 12)
+                MsgBox("O arquivo " & NomeArquivo & ".txt está vazio.")
             Else
                 MsgBox(ex.ErrorCode & " - " & ex.Message & vbCrLf & vbCrLf & "Comando Executado: " & propComandoSql)
                 Return False
