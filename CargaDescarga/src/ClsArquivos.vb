@@ -24,29 +24,27 @@ Public Class ClsArquivos
     End Function
 
     Private Function CarregaArquivo(ByVal Caminho As String, ByVal nomeArquivo As String, ByVal nomeDaTabela As String, ByRef BD As ClsBD) As Boolean
-        Dim CaminhoDoArquivoTXT, cmdSql, nomeDoTXT, nomeDaTempTabela As String
+        Dim cmdSql, nomeDoTXT As String
         Dim sucesso As Boolean = True
 
-        CaminhoDoArquivoTXT = Caminho
         nomeDoTXT = nomeArquivo & "#txt"
-        nomeDaTempTabela = nomeDaTabela
 
         ' The Jet text driver takes the folder as DATABASE and the file name with "#" in place of
         ' the dot. HDR=No makes the first line data. SELECT * needs the file's columns in the same
         ' order as the _Temp table's columns.
-        cmdSql = "INSERT INTO " & nomeDaTempTabela & "_Temp " & " SELECT * FROM [Text;FMT=CSVDelimited;HDR=No;DATABASE=" & CaminhoDoArquivoTXT & ";].[" & nomeDoTXT & "]"
+        cmdSql = "INSERT INTO " & nomeDaTabela & "_Temp " & " SELECT * FROM [Text;FMT=CSVDelimited;HDR=No;DATABASE=" & Caminho & ";].[" & nomeDoTXT & "]"
         ' The temp table is emptied and loaded first. The real table is cleared only after the
         ' file loaded, so a bad file leaves the previous data in place.
-        BD.ComandoSql = "DELETE " & nomeDaTempTabela & "_Temp.* FROM " & nomeDaTempTabela & "_Temp"
+        BD.ComandoSql = "DELETE " & nomeDaTabela & "_Temp.* FROM " & nomeDaTabela & "_Temp"
         If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
             'carrega o arquivo no banco
             BD.ComandoSql = cmdSql
             If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
-                BD.ComandoSql = "delete from " & nomeDaTempTabela
+                BD.ComandoSql = "delete from " & nomeDaTabela
                 If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
                     ' This runs the saved query named "Insere" plus the table name, so that query
                     ' must exist for every table passed in.
-                    BD.ComandoSql = "Insere" & nomeDaTempTabela
+                    BD.ComandoSql = "Insere" & nomeDaTabela
                     If BD.SQL(ClsBD.TipoConsulta.Vazia, True) Then
                     Else
                         sucesso = False 'erro ao rodar a rotina de inserir
@@ -67,8 +65,7 @@ Public Class ClsArquivos
     Public Function CarregarArquivos(ByVal Pasta As String) As Boolean
 
         Dim BD As New ClsBD
-        Dim status As Boolean = True
-        status = False
+        Dim status As Boolean = False
         BD.abreBD()
 
         ' The tables load in this order and loading stops at the first failure. Tables after it
@@ -315,7 +312,7 @@ Public Class ClsArquivos
 
     Private Function CriaTXTdeSelecao(ByVal ComandoSQL As String, ByVal NomeCaminhoTxt As String) As Boolean
         Dim BD As New ClsBD
-        Dim sincrono As Boolean = False
+        Dim sucesso As Boolean = False
         BD.abreBD()
         BD.ComandoSql = ComandoSQL
 
@@ -345,12 +342,12 @@ Public Class ClsArquivos
                     linha = ""
                 End While
                 objTxt.Close()
-                sincrono = True
+                sucesso = True
             Catch ex As Exception
             End Try
         End If
         BD.Finaliza()
-        Return sincrono
+        Return sucesso
     End Function
 
     Private Function ExportaTodosTxt() As Boolean
@@ -395,13 +392,13 @@ Public Class ClsArquivos
         End If
 
         ' All lines are built in S and written in one call at the end.
-        Dim bd As New IO.StreamWriter(ArquivoTXTRes_Carga)
+        Dim arquivoTxt As New IO.StreamWriter(ArquivoTXTRes_Carga)
 
-        Dim conn As New ClsBD
-        conn.abreBD()
-        conn.ComandoSql = "SELECT * FROM CargaEDescarga"
-        Call conn.SQL(ClsBD.TipoConsulta.DataReader, False)
-        While conn.DataReader.Read
+        Dim BD As New ClsBD
+        BD.abreBD()
+        BD.ComandoSql = "SELECT * FROM CargaEDescarga"
+        Call BD.SQL(ClsBD.TipoConsulta.DataReader, False)
+        While BD.DataReader.Read
             Dim gid As Guid
             ' A new Guid is made for every row on every export, so the same record gets a
             ' different Id each time the file is written.
@@ -409,49 +406,49 @@ Public Class ClsArquivos
             L = gid.ToString & ";"
             Dim x As Integer
             For x = 0 To 14
-                L = L & conn.DataReader(x) & ";"
+                L = L & BD.DataReader(x) & ";"
             Next
             ' Columns 15 and 16 are merged into one field joined by " - ", and a new Guid comes
             ' first. A view with N columns therefore gives N fields per line: with 22 columns, 1 +
             ' 15 + 1 + 5 = 22.
-            L = L & conn.DataReader(15) & " - " & conn.DataReader(16) & ";"
-            For x = 17 To conn.DataReader.FieldCount - 1
-                L = L & conn.DataReader(x) & ";"
+            L = L & BD.DataReader(15) & " - " & BD.DataReader(16) & ";"
+            For x = 17 To BD.DataReader.FieldCount - 1
+                L = L & BD.DataReader(x) & ";"
             Next
             L = L.Substring(0, L.Length - 1)
             L = L + vbCrLf
             S = S & L
         End While
 
-        conn.ComandoSql = "SELECT * FROM ConsDescargasSemCarga"
-        Call conn.SQL(ClsBD.TipoConsulta.DataReader, False)
+        BD.ComandoSql = "SELECT * FROM ConsDescargasSemCarga"
+        Call BD.SQL(ClsBD.TipoConsulta.DataReader, False)
 
-        While conn.DataReader.Read
+        While BD.DataReader.Read
             Dim gid As Guid
             gid = Guid.NewGuid()
             L = gid.ToString & ";"
             Dim x As Integer
             For x = 0 To 17
-                L = L & conn.DataReader(x) & ";"
+                L = L & BD.DataReader(x) & ";"
             Next
             ' An extra empty field is added after column 17, and the Guid comes first, so a view
             ' with M columns gives M + 2 fields. Lines from both views only line up when
             ' CargaEDescarga has two more columns than ConsDescargasSemCarga, for example 22 and
             ' 20.
             L = L & ";"
-            For x = 18 To conn.DataReader.FieldCount - 1
-                L = L & conn.DataReader(x) & ";"
+            For x = 18 To BD.DataReader.FieldCount - 1
+                L = L & BD.DataReader(x) & ";"
             Next
             L = L.Substring(0, L.Length - 1)
             L = L + vbCrLf
             S = S & L
         End While
 
-        bd.Write(S)
-        bd.Close()
-        conn.Finaliza()
-        conn = Nothing
-        bd = Nothing
+        arquivoTxt.Write(S)
+        arquivoTxt.Close()
+        BD.Finaliza()
+        BD = Nothing
+        arquivoTxt = Nothing
 
     End Sub
 
