@@ -1,7 +1,7 @@
 Public Class ClsCargaDescarga
     Sub GeraRelacionamentos()
         Dim BD1, BD2 As New ClsBD
-        Dim M, PriDescarga, CodObra, Placa, NJaz, Mat, HoraIniCarga As String
+        Dim IDCarga, PriDescarga, CodObra, Placa, NJaz, Mat, HoraIniCarga As String
         BD1.abreBD()
         BD2.abreBD()
         Try
@@ -12,14 +12,14 @@ Public Class ClsCargaDescarga
                     Placa = BD1.DataReader("PLACA")
                     NJaz = BD1.DataReader("Nome_Jaz")
                     Mat = BD1.DataReader("Material")
-                    M = BD1.DataReader("SEQ_ID")
+                    IDCarga = BD1.DataReader("SEQ_ID")
                     HoraIniCarga = BD1.DataReader("HORAINI_CA")
 
                     BD2.ComandoSql = "SELECT SEQ_ID FROM RES_DESCARGA WHERE PLACA='" & Replace(Placa, "'", "''") & "' and Material = '" & Replace(Mat, "'", "''") & "' and Nome_Jaz = '" & Replace(NJaz, "'", "''") & "' and COD_OBRA = '" & Replace(CodObra, "'", "''") & "' and HORAINI_DE > #" & HoraIniCarga & "# and SEQ_ID Not In (select SEQ_ID_DESCARGA from CARGA_DESCARGA) ORDER BY DATA, HORAINI_DE"
                     If BD2.SQL(ClsBD.TipoConsulta.PrimeiroResultado, False) Then
                         If Not BD2.PrimeiraLinha Is Nothing Then
                             PriDescarga = BD2.PrimeiraLinha
-                            InsereRelacionamento(M, PriDescarga, BD2)
+                            InsereRelacionamento(IDCarga, PriDescarga, BD2)
                         End If
                     End If
                 End While
