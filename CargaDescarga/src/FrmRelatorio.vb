@@ -11,7 +11,7 @@ Public Class FrmRelatorio
     ''' Closing releases the report document and restores the main menu, and sets MDIMain.Supervisor
     ''' back to 1.
     ''' </summary>
-    Private Sub FrmRelPendencias_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub FrmRelatorio_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         CRView = Nothing
         cr.Close()
         cr = Nothing

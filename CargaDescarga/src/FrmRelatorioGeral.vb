@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 
 Public Class FrmRelatorioGeral
-    Private Sub FrmRelatorioBAse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmRelatorioGeral_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim MyConn As OleDbConnection
         Dim Da As OleDbDataAdapter
@@ -31,7 +31,7 @@ Public Class FrmRelatorioGeral
         Dim MyConn As OleDbConnection
         Dim Da As OleDbDataAdapter
         Dim Ds As DataSet
-        Dim Buffer As String
+        Dim ComandoSql As String
         Dim fVisualizador As FrmVisualizador
         Dim mCrys As CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim AppPath As String
@@ -39,7 +39,7 @@ Public Class FrmRelatorioGeral
 
         ' Jet OLE DB binds the ? placeholders by position, not by name, so parameters must be
         ' added in the order site, start, end.
-        Buffer = "select s.cod_obra, s.placa, s.material, sum(s.volume) as total, 'TON' as unidade from res_saida as s " & _
+        ComandoSql = "select s.cod_obra, s.placa, s.material, sum(s.volume) as total, 'TON' as unidade from res_saida as s " & _
                  "left outer join obra o on o.cod_obra = s.cod_obra " & _
                  "where s.cod_obra = ? and data between ? and ? " & _
                  "group by s.cod_obra, s.placa, s.material " & _
@@ -48,7 +48,7 @@ Public Class FrmRelatorioGeral
         MyConn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\CargaDesc.mdb;" & _
      "Persist Security Info=True;Jet OLEDB:Database Password=DATABASE_PASSWORD")
 
-        Da = New OleDbDataAdapter(Buffer, MyConn)
+        Da = New OleDbDataAdapter(ComandoSql, MyConn)
         ' CStr of a missing selection gives Nothing, so an empty string is sent in its place.
         Da.SelectCommand.Parameters.AddWithValue("@obra", If(CStr(cbObras.SelectedValue), ""))
         Da.SelectCommand.Parameters.Add("@inicio", OleDbType.Date).Value = edDataInicial.Value.Date
