@@ -33,7 +33,6 @@ Public Class FrmPalm
         LblStatus.Text = "Carregando arquivos."
         Recebe = False
         If Arq.CarregarArquivos(EnderecoSaida) Then
-            Dim n As Integer = 0
             LblStatus.Text = "Criando tabelas."
             If Arq.CriarArquivosPalm Then
                 LblStatus.Text = "Carregando nomes."

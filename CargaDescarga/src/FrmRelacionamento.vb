@@ -147,8 +147,6 @@ Public Class FrmRelacionamento
         End If
         Me.GRIDCARGA.Refresh()
         Me.GRIDDESCARGA.Refresh()
-        Me.GRIDCARGA.Refresh()
-        Me.GRIDDESCARGA.Refresh()
         ProcuraIndice = True
     End Sub
     Private Sub GRIDDESCARGA_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GRIDDESCARGA.SelectionChanged

@@ -114,7 +114,7 @@ Public Class MDIMain
     Private Sub MDIMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A count above 1 means another copy is already running, so this copy closes before the
         ' login is shown.
-        If Processo() > 1 Then
+        If ContaProcessos() > 1 Then
             Me.Close()
         Else
             Try
@@ -132,9 +132,9 @@ Public Class MDIMain
     ''' Counts running processes with this executable's name, including this one, so a lone instance
     ''' returns 1.
     ''' </summary>
-    Private Function Processo() As Integer
+    Private Function ContaProcessos() As Integer
         Dim a As Integer = 0
-        Dim p As New Process
+        Dim p As Process
         For Each p In Process.GetProcessesByName(Process.GetCurrentProcess.ProcessName)
             a += 1
         Next
