@@ -1,4 +1,4 @@
-' Jobs 8, 15 and 16: Mostrar dados (FrmGRID), Pastas do sistema (FrmConfiguracoes) and Cadastro de
+' Mostrar dados (FrmGRID), Pastas do sistema (FrmConfiguracoes) and Cadastro de
 ' usuários (FrmUsuarios), each opened from MDIMain's menu after a login.
 Public Class Cadastros
     ''' <summary>Each entry of FrmGRID's combo and the table it shows.</summary>

@@ -1,4 +1,4 @@
-' Job 1: the start. MDIMain_Load shows the login; the user and password are checked against table
+' The start. MDIMain_Load shows the login; the user and password are checked against table
 ' Usuarios, and the folders come from table Enderecos once the login has closed.
 Public Class Inicio
     Public Sub New()

@@ -1,4 +1,4 @@
-' Jobs 2 to 7: loadings (RES_CARGA) and unloadings (RES_DESCARGA) linked by rows of CARGA_DESCARGA,
+' Loadings (RES_CARGA) and unloadings (RES_DESCARGA) linked by rows of CARGA_DESCARGA,
 ' from MDIMain's menu: Pendências, Relacionamentos, the details dialog, Gerar and Limpar
 ' relacionamentos, Descargas sem carga.
 Public Class Relacionamentos

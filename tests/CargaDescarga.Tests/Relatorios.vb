@@ -1,4 +1,4 @@
-' Jobs 9 and 10: the reports, shown through the report stand-in (a viewer that lists the report's
+' The reports, shown through the report stand-in (a viewer that lists the report's
 ' rows under a header with its title and parameter values).
 Public Class Relatorios
     Public Sub New()
