@@ -34,18 +34,22 @@ Public Class ClsArquivos
         ' order as the _Temp table's columns.
         cmdSql = "INSERT INTO " & nomeDaTabela & "_Temp " & " SELECT * FROM [Text;FMT=CSVDelimited;HDR=No;DATABASE=" & Caminho & ";].[" & nomeDoTXT & "]"
         ' The temp table is emptied and loaded first. The real table is cleared only after the
-        ' file loaded, so a bad file leaves the previous data in place.
+        ' file loaded, so a bad file leaves the previous data in place. The clearing and the saved
+        ' insert are one transaction: if either fails, closing the connection (the caller's
+        ' Finaliza) rolls it back.
         BD.ComandoSql = "DELETE " & nomeDaTabela & "_Temp.* FROM " & nomeDaTabela & "_Temp"
         If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
             'carrega o arquivo no banco
             BD.ComandoSql = cmdSql
             If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
+                BD.Comm.Transaction = BD.Conn.BeginTransaction()
                 BD.ComandoSql = "delete from " & nomeDaTabela
                 If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
                     ' This runs the saved query named "Insere" plus the table name, so that query
                     ' must exist for every table passed in.
                     BD.ComandoSql = "Insere" & nomeDaTabela
                     If BD.SQL(ClsBD.TipoConsulta.Vazia, True) Then
+                        BD.Comm.Transaction.Commit()
                     Else
                         sucesso = False 'erro ao rodar a rotina de inserir
                     End If
@@ -138,8 +142,10 @@ Public Class ClsArquivos
 
             BD.ComandoSql = "DELETE " & tabela & "_Temp.* FROM " & tabela & "_Temp"
             If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
-                ' JAZ_OBRA is emptied before checking that the file exists, so a missing file
-                ' leaves the table empty and returns False.
+                ' JAZ_OBRA is emptied before checking that the file exists, in a transaction that
+                ' commits after the file is read: a missing file returns False, and closing the
+                ' connection (the caller's Finaliza) rolls the emptying back.
+                BD.Comm.Transaction = BD.Conn.BeginTransaction()
                 BD.ComandoSql = "delete from " & tabela
                 If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
                     If IO.File.Exists(arquivoJazObra) Then
@@ -164,6 +170,7 @@ Public Class ClsArquivos
                         End While
                         Inserir = Nothing
                         ReadJazObra.Close()
+                        BD.Comm.Transaction.Commit()
                     Else : status = False
                     End If
                 End If
@@ -195,19 +202,24 @@ Public Class ClsArquivos
         BD.abreBD()
 
         ' EnderecoPalmPc must end with a path separator. Each set is copied into its _TEMP table
-        ' first, and the stored delete and insert run only after that copy succeeds.
+        ' first, and the stored delete and insert run only after that copy succeeds, in one
+        ' transaction that Finaliza rolls back if the insert fails.
         BD.ComandoSql = "INSERT INTO RES_CARGA_TEMP SELECT SFTable.* FROM SFTable IN '" & EnderecoPalmPc & "RES_CARGA.MDB'"
         If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
+            BD.Comm.Transaction = BD.Conn.BeginTransaction()
             BD.ComandoSql = "ApagaRES_CARGA"
             If BD.SQL(ClsBD.TipoConsulta.Vazia, True) Then
                 BD.ComandoSql = "InsereRES_CARGA"
                 If BD.SQL(ClsBD.TipoConsulta.Vazia, True) Then
+                    BD.Comm.Transaction.Commit()
                     BD.ComandoSql = "INSERT INTO RES_DESCARGA_TEMP SELECT SFTable.* FROM SFTable IN '" & EnderecoPalmPc & "RES_DESC.MDB'"
                     If BD.SQL(ClsBD.TipoConsulta.Vazia, False) Then
+                        BD.Comm.Transaction = BD.Conn.BeginTransaction()
                         BD.ComandoSql = "ApagaRES_DESCARGA"
                         If BD.SQL(ClsBD.TipoConsulta.Vazia, True) Then
                             BD.ComandoSql = "InsereRES_DESCARGA"
                             If BD.SQL(ClsBD.TipoConsulta.Vazia, True) Then
+                                BD.Comm.Transaction.Commit()
                                 BD.ComandoSql = "delete from PONTO_TEMP"
                                 BD.SQL(ClsBD.TipoConsulta.Vazia, False)
 

@@ -95,7 +95,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Protected Overrides Function BeginDbTransaction(ByVal isolationLevel As IsolationLevel) As Common.DbTransaction
-            Throw New NotSupportedException()
+            Return New OleDbTransaction(Me, Db.BeginTransaction())
         End Function
 
         Public Overrides Sub ChangeDatabase(ByVal databaseName As String)
@@ -121,6 +121,39 @@ Namespace Global.System.Data.OleDb
             If IO.Directory.Exists(dir) Then found = Array.Find(IO.Directory.GetFileSystemEntries(dir), Function(f) String.Equals(IO.Path.GetFileName(f), name, StringComparison.OrdinalIgnoreCase))
             Return If(found, IO.Path.Combine(dir, name))
         End Function
+    End Class
+
+    ' SQLite's transaction of the connection; closing the connection rolls back what was not committed.
+    Public Class OleDbTransaction
+        Inherits Common.DbTransaction
+
+        Private ReadOnly _connection As OleDbConnection
+        Private ReadOnly _transaction As Global.Mono.Data.Sqlite.SqliteTransaction
+
+        Friend Sub New(ByVal connection As OleDbConnection, ByVal transaction As Global.Mono.Data.Sqlite.SqliteTransaction)
+            _connection = connection
+            _transaction = transaction
+        End Sub
+
+        Protected Overrides ReadOnly Property DbConnection As Common.DbConnection
+            Get
+                Return _connection
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
+            Get
+                Return _transaction.IsolationLevel
+            End Get
+        End Property
+
+        Public Overrides Sub Commit()
+            _transaction.Commit()
+        End Sub
+
+        Public Overrides Sub Rollback()
+            _transaction.Rollback()
+        End Sub
     End Class
 
     Public Class OleDbCommand
